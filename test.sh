@@ -1,0 +1,11 @@
+#!/usr/bin/env bash
+# Builds both parts, the stand-ins and the tests, then runs every test with xunit's console
+# runner under Mono and Xvfb.
+set -euo pipefail
+cd "$(dirname "$0")"
+tests=(002_FarmingStudio21/tests/FarmingStudio21.Tests.vbproj)
+for p in "${tests[@]}"; do dotnet build -nologo -v q "$p"; done
+runner="${NUGET_PACKAGES:-$HOME/.nuget/packages}/xunit.runner.console/2.9.3/tools/net48/xunit.console.exe"
+dlls=()
+for p in "${tests[@]}"; do dlls+=("$(dirname "$p")/bin/Debug/net48/$(basename "$p" .vbproj).dll"); done
+xvfb-run -a mono "$runner" "${dlls[@]}" -parallel none
