@@ -3,7 +3,8 @@
 # runner under Mono and Xvfb.
 set -euo pipefail
 cd "$(dirname "$0")"
-tests=(002_FarmingStudio21/tests/FarmingStudio21.Tests.vbproj)
+tests=(001_MetroSuiteExtension/tests/MetroSuiteExtension.Tests.vbproj 002_FarmingStudio21/tests/FarmingStudio21.Tests.vbproj)
+dotnet build -nologo -v q 001_MetroSuiteExtension/example/MetroSuiteExtension.Example.vbproj
 for p in "${tests[@]}"; do dotnet build -nologo -v q "$p"; done
 runner="${NUGET_PACKAGES:-$HOME/.nuget/packages}/xunit.runner.console/2.9.3/tools/net48/xunit.console.exe"
 dlls=()

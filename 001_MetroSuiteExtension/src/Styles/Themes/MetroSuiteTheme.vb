@@ -895,6 +895,7 @@ Namespace Styles.Themes
                 If TypeOf child Is MetroKnob Then StyleKnob(DirectCast(child, MetroKnob))
                 If TypeOf child Is MetroDatagridView Then StyleDatagrid(DirectCast(child, MetroDatagridView))
                 If TypeOf child Is MetroTabControlVS Then StyleTabControlVS(DirectCast(child, MetroTabControlVS))
+                If TypeOf child Is MetroTag Then StyleTag(DirectCast(child, MetroTag))
             Next
         End Sub
 
@@ -902,7 +903,7 @@ Namespace Styles.Themes
         ''' Saves the theme to a file with the specified filename.
         ''' </summary>
         ''' <param name="filename">The name of the new file.</param>
-        Public Sub ToFile(ByVal filename As String)
+        Public Sub ToFile(ByVal filename As String) Implements IMetroSuiteTheme.ToFile
             ' A StreamWriter given only a path creates the file or overwrites an existing one, and
             ' writes UTF-8. Line order does not matter to FromFile, because every line becomes its
             ' own key.
