@@ -7,9 +7,8 @@ tests=(001_MetroSuiteExtension/tests/MetroSuiteExtension.Tests.vbproj 002_Farmin
 dotnet build -nologo -v q 001_MetroSuiteExtension/example/MetroSuiteExtension.Example.vbproj
 for p in "${tests[@]}"; do dotnet build -nologo -v q "$p"; done
 # The windowscodecs.dll stand-in goes beside FarmingStudio21.exe, in the program's and its tests' folders.
-for d in 002_FarmingStudio21/src/bin/Debug/net48 002_FarmingStudio21/tests/bin/Debug/net48; do
-    gcc -shared -fPIC -O2 -o "$d/windowscodecs.dll" stubs/windowscodecs/windowscodecs.c $(pkg-config --cflags --libs MagickWand)
-done
+gcc -shared -fPIC -O2 -o 002_FarmingStudio21/src/bin/Debug/net48/windowscodecs.dll stubs/windowscodecs/windowscodecs.c $(pkg-config --cflags --libs MagickWand)
+cp 002_FarmingStudio21/src/bin/Debug/net48/windowscodecs.dll 002_FarmingStudio21/tests/bin/Debug/net48/
 runner="${NUGET_PACKAGES:-$HOME/.nuget/packages}/xunit.runner.console/2.9.3/tools/net48/xunit.console.exe"
 dlls=()
 for p in "${tests[@]}"; do dlls+=("$(dirname "$p")/bin/Debug/net48/$(basename "$p" .vbproj).dll"); done
