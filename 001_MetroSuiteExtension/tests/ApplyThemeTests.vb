@@ -56,20 +56,23 @@ Public Class ApplyThemeTests
         Assert.Equal(Color.Orange, plain.BackColor)
     End Sub
 
-    ' Job 8: each ready-made theme names itself and themes a MetroTag with its own colours.
+    ' Job 8: each ready-made theme names itself and themes a MetroTag with its own colours, and
+    ' tab header text stands out from the header.
     <Fact>
     Public Sub ReadyMadeThemesApplyTheirOwnColours()
         Dim themes As MetroSuiteTheme() = {New MetroSteamTheme(), New SamsungHealthTheme(), New NavyPinkTheme(), New SoftDarkTheme(),
             New SoftLightTheme(), New SuperCleanTheme(), New TwitchTheme(), New YoutubeDarkTheme(), New YoutubeLightTheme()}
         For Each theme In themes
             Dim tag As New MetroTag()
+            Dim tabs As New MetroTabControl()
             Dim form As New MetroForm()
-            form.Controls.Add(tag)
+            form.Controls.AddRange(New Control() {tag, tabs})
             theme.ApplyTheme(form)
             Assert.Equal(theme.GetType().Name, theme.Name)
             Assert.False(theme.TagColor.IsEmpty)
             Assert.Equal(theme.TagColor, tag.TagColor)
             Assert.Equal(theme.FormBackColor, form.BackColor)
+            Assert.True(Math.Abs(tabs.HeaderForeColor.GetBrightness() - tabs.HeaderItemColor.GetBrightness()) > 0.25F, theme.Name)
         Next
     End Sub
 End Class

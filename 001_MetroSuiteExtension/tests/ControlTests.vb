@@ -2,8 +2,8 @@ Imports System.Drawing.Drawing2D
 
 Public Class ControlTests
 
-    ' Job 4: Value is clamped at Maximum, ProgressChanged reports the clamped value, and lowering
-    ' Maximum pulls Value down with it without an event.
+    ' Job 4: Value is clamped at Maximum, ProgressChanged reports the clamped value, lowering
+    ' Maximum pulls Value down with it without an event, and a Maximum of 0 still paints.
     <Fact>
     Public Sub TriangularProgressClampsValueAndReportsIt()
         Dim progress As New MetroTriangularProgress()
@@ -17,6 +17,11 @@ Public Class ControlTests
         Assert.Equal(20, progress.Value)
 
         Assert.Equal({100, 30}, reported)
+        progress.Maximum = 0
+        progress.Size = New Size(60, 50)
+        Using bmp As New Bitmap(progress.Width, progress.Height)
+            progress.DrawToBitmap(bmp, New Rectangle(0, 0, progress.Width, progress.Height))
+        End Using
     End Sub
 
     ' Job 4: the Dark preset sets the dark colours; Custom keeps the colours and turns AutoStyle off.
@@ -45,7 +50,7 @@ Public Class ControlTests
     End Function
 
     ' Job 3: a MetroTag is filled with TagColor inside its border, the border lies on its edge,
-    ' its rounded corners show the background, and the hatch mixes EffectColor into the fill.
+    ' its rounded corners follow Curve, and the hatch mixes EffectColor into the fill.
     <Fact>
     Public Sub TagPaintsFillBorderAndHatch()
         Dim tag As New MetroTag With {.TagColor = Color.Red, .BorderColor = Color.Blue, .EffectColor = Color.Yellow, .DrawHatchEffect = False}
@@ -54,6 +59,10 @@ Public Class ControlTests
             Assert.True(plain.GetPixel(0, 10).B > 100, "border on the left edge")
             Assert.True(plain.GetPixel(74, 10).B > 100, "border on the right edge")
             Assert.Equal(Color.Lime.ToArgb(), plain.GetPixel(0, 0).ToArgb())
+        End Using
+        tag.Curve = 0
+        Using square As Bitmap = Draw(tag)
+            Assert.NotEqual(Color.Lime.ToArgb(), square.GetPixel(0, 0).ToArgb())
         End Using
 
         tag.DrawBorder = False

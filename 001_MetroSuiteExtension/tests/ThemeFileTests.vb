@@ -2,7 +2,7 @@ Imports System.IO
 
 Public Class ThemeFileTests
     ' Members of the theme that the file format does not carry.
-    Private Shared ReadOnly NotInFile As String() = {"ButtonDisabledColor", "ExpanderArrowColor", "ExpanderDefaultColor", "ExpanderHoverColor", "ExpanderPatternColor"}
+    Private Shared ReadOnly NotInFile As String() = {"ExpanderDefaultColor"}
 
     Private Shared Function WriteTemp(ParamArray lines As String()) As String
         Dim path As String = System.IO.Path.GetTempFileName()
@@ -24,7 +24,7 @@ Public Class ThemeFileTests
 
         Dim loaded As MetroSuiteTheme = New MetroSuiteTheme().FromFile(path)
 
-        Assert.Equal(157, colours.Count)
+        Assert.Equal(161, colours.Count)
         For Each p In colours
             Assert.Equal(CType(p.GetValue(theme), Color).ToArgb(), CType(p.GetValue(loaded), Color).ToArgb())
         Next

@@ -216,14 +216,14 @@ Public Class MetroTag
                 ' The hatch draws lines in EffectColor over a TagColor background, so TagColor
                 ' still shows between the lines.
                 Using bTag As New HatchBrush(_EffectStyle, _EffectColor, _TagColor)
-                    g.FillRoundedPath(bTag, vRect, 3, True, True, True, True)
+                    g.FillRoundedPath(bTag, vRect, _Curve, True, True, True, True)
                 End Using
             Else
-                g.FillRoundedPath(mText, vRect, 3, True, True, True, True)
+                g.FillRoundedPath(mText, vRect, _Curve, True, True, True, True)
             End If
 
             ' The border is drawn after the fill so it lies on top of the fill's edge.
-            If _DrawBorder = True Then g.DrawRoundedPath(pTag, vRect, 3, True, True, True, True)
+            If _DrawBorder = True Then g.DrawRoundedPath(pTag, vRect, _Curve, True, True, True, True)
 
             ' The recolouring must come after both fills; moved earlier, the tag would be filled
             ' with ForeColor.

@@ -251,17 +251,17 @@ Public Class MetroTriangularProgress
         ' 100) + 2 = 52, so the apex sits at y = 50. At Value = Maximum it reaches y = 0, the
         ' outer apex. The + 2 keeps the apex at least two pixels above the gradient's start point
         ' at (Width / 2, Height), so the two never coincide.
-        Dim fHeight As Integer = CInt(_Value / _Maximum * (Height - 2)) + 2
+        Dim fHeight As Integer = CInt(If(_Maximum = 0, 0, _Value / _Maximum) * (Height - 2)) + 2
         ' The progress triangle shares both base corners with the outline; only its apex moves.
         Dim vPoints As Point() = New Point(2) {New Point(0, Height - 1), New Point(CInt(Width / 2), Height - fHeight), New Point(Width, Height - 1)}
         g.SmoothingMode = SmoothingMode.AntiAlias
 
         Using p As New Pen(_BorderColor)
-            g.DrawPolygon(p, New Point(2) {New Point(0, Height - 1), New Point(CInt(Width / 2), 0), New Point(Width, Height - 1)})
-
             Using s As New SolidBrush(_DefaultColor)
                 g.FillPolygon(s, New Point(2) {New Point(0, Height - 1), New Point(CInt(Width / 2), 0), New Point(Width, Height - 1)})
             End Using
+
+            g.DrawPolygon(p, New Point(2) {New Point(0, Height - 1), New Point(CInt(Width / 2), 0), New Point(Width, Height - 1)})
         End Using
 
         ' The gradient runs from the bottom centre in ProgressColor up to the progress apex. When

@@ -152,7 +152,7 @@ Public Class MetroSteamTheme
         TabBorderColor = _DefaultColor
         TabItemForeColor = _DefaultForeColor
         TabHeaderItemColor = _DefaultColor
-        TabHeaderForeColor = Design.MetroColors.ChangeColorBrightness(_DefaultColor, -0.5)
+        TabHeaderForeColor = Design.MetroColors.ChangeColorBrightness(_DefaultColor, 0.5)
         TabContainerColor = _DefaultColor
 
         BalloonBorderColor = _BorderColor

@@ -601,6 +601,7 @@ Namespace Styles.Themes
             If data.ContainsKey("ButtonPressedColor") Then theme.ButtonPressedColor = GetColorFromString(data("ButtonPressedColor"))
             If data.ContainsKey("ButtonBorderColor") Then theme.ButtonBorderColor = GetColorFromString(data("ButtonBorderColor"))
             If data.ContainsKey("ButtonForeColor") Then theme.ButtonForeColor = GetColorFromString(data("ButtonForeColor"))
+            If data.ContainsKey("ButtonDisabledColor") Then theme.ButtonDisabledColor = GetColorFromString(data("ButtonDisabledColor"))
 #End Region
 
 #Region "Checker"
@@ -831,6 +832,12 @@ Namespace Styles.Themes
             If data.ContainsKey("TagForeColor") Then theme.TagForeColor = GetColorFromString(data("TagForeColor"))
 #End Region
 
+#Region "Expander"
+            If data.ContainsKey("ExpanderArrowColor") Then theme.ExpanderArrowColor = GetColorFromString(data("ExpanderArrowColor"))
+            If data.ContainsKey("ExpanderHoverColor") Then theme.ExpanderHoverColor = GetColorFromString(data("ExpanderHoverColor"))
+            If data.ContainsKey("ExpanderPatternColor") Then theme.ExpanderPatternColor = GetColorFromString(data("ExpanderPatternColor"))
+#End Region
+
             ' This is returned even when no key matched, for example when the file holds unrelated
             ' text.
             Return theme
@@ -931,6 +938,7 @@ Namespace Styles.Themes
                 writer.WriteLine("ButtonPressedColor=" & PropertyToString(Me.ButtonPressedColor))
                 writer.WriteLine("ButtonBorderColor=" & PropertyToString(Me.ButtonBorderColor))
                 writer.WriteLine("ButtonForeColor=" & PropertyToString(Me.ButtonForeColor))
+                writer.WriteLine("ButtonDisabledColor=" & PropertyToString(Me.ButtonDisabledColor))
                 writer.WriteLine("-----------------------------------------")
                 writer.WriteLine("CheckerPressedColor=" & PropertyToString(Me.CheckerPressedColor))
                 writer.WriteLine("CheckerDefaultColor=" & PropertyToString(Me.CheckerDefaultColor))
@@ -1108,6 +1116,12 @@ Namespace Styles.Themes
                 writer.WriteLine("TagBorderColor=" & PropertyToString(Me.TagBorderColor))
                 writer.WriteLine("TagEffectColor=" & PropertyToString(Me.TagEffectColor))
                 writer.WriteLine("TagForeColor=" & PropertyToString(Me.TagForeColor))
+                writer.WriteLine("-----------------------------------------")
+                ' ExpanderDefaultColor is left out: no ready-made theme sets it, and written unset
+                ' it would load back as White, behind the expander's white arrow and pattern.
+                writer.WriteLine("ExpanderArrowColor=" & PropertyToString(Me.ExpanderArrowColor))
+                writer.WriteLine("ExpanderHoverColor=" & PropertyToString(Me.ExpanderHoverColor))
+                writer.WriteLine("ExpanderPatternColor=" & PropertyToString(Me.ExpanderPatternColor))
                 writer.WriteLine("-----------------------------------------")
                 writer.Close()
             End Using

@@ -387,7 +387,7 @@ Public Class NavyPinkTheme
         TabBorderColor = _DefaultColor
         TabItemForeColor = _DefaultForeColor
         TabHeaderItemColor = _DefaultColor
-        TabHeaderForeColor = MetroColors.ChangeColorBrightness(_DefaultColor, -0.4F)
+        TabHeaderForeColor = MetroColors.ChangeColorBrightness(_DefaultColor, 0.4F)
         TabContainerColor = _DefaultColor
 
         BalloonBorderColor = _BorderColor

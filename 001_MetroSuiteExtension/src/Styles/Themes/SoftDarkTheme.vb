@@ -177,7 +177,7 @@ Namespace Styles.Themes
 
             'TabHeader
             TabHeaderItemColor = _DefaultColor
-            TabHeaderForeColor = ChangeColorBrightness(_DefaultColor, -0.4F)
+            TabHeaderForeColor = ChangeColorBrightness(_DefaultColor, 0.4F)
 
             'TabContainer
             TabContainerColor = _DefaultColor

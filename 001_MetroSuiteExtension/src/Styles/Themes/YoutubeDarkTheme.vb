@@ -153,7 +153,7 @@ Namespace Styles.Themes
             Me.TabBorderColor = _DefaultColor
             Me.TabItemForeColor = _DefaultForeColor
             Me.TabHeaderItemColor = _DefaultColor
-            Me.TabHeaderForeColor = Design.MetroColors.ChangeColorBrightness(_DefaultColor, -0.4F)
+            Me.TabHeaderForeColor = Design.MetroColors.ChangeColorBrightness(_DefaultColor, 0.4F)
             Me.TabContainerColor = _DefaultColor
             Me.BalloonBorderColor = _BorderColor
             Me.BalloonDefaultColor = _DefaultColor
