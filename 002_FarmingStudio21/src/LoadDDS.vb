@@ -55,8 +55,8 @@ Public Class LoadDDS
     Private GUID_WICPixelFormat32bppBGRA As New Guid("{6fddc324-4e03-4bfe-b185-3d77768dc90f}")
     ''' <summary>
     ''' Shows frame 0 of the file in Form1.PictureBox19. If any step fails, it returns silently and
-    ''' leaves the picture as it was. Each interface is released only inside the branch where it was
-    ''' obtained, in reverse order of creation.
+    ''' leaves the picture as it was. Each interface that was obtained is released, in reverse
+    ''' order of creation, and the picture it replaces is disposed.
     ''' </summary>
     Public Sub GetDDSFile(ByVal DDSPath As String)
         Dim filename As String = DDSPath
@@ -110,15 +110,17 @@ Public Class LoadDDS
                                             ' The bits must be unlocked before the bitmap is
                                             ' handed to the control.
                                             bitmap.UnlockBits(BmpData)
+                                            Dim previous As Image = Form1.PictureBox19.Image
                                             Form1.PictureBox19.Image = bitmap
+                                            If previous IsNot Nothing Then previous.Dispose()
                                         End If
                                         Marshal.Release(pILock)
                                     End If
                                 End If
                                 Marshal.Release(pIBitmapNonPre)
                             End If
-                            Marshal.Release(pIFormatConverter)
                         End If
+                        If pIFormatConverter <> IntPtr.Zero Then Marshal.Release(pIFormatConverter)
                         Marshal.Release(pIBitmapFrame)
                     End If
                 End If
