@@ -1,6 +1,6 @@
 Public Class ApplyThemeTests
 
-    ' Job 5: ApplyTheme colours a MetroForm and every Metro control below it, however deeply nested.
+    ' ApplyTheme colours a MetroForm and every Metro control below it, however deeply nested.
     <Fact>
     Public Sub ApplyThemeColoursTheFormAndEveryNestedMetroControl()
         Dim theme As New TwitchTheme()
@@ -56,7 +56,7 @@ Public Class ApplyThemeTests
         Assert.Equal(Color.Orange, plain.BackColor)
     End Sub
 
-    ' Job 8: each ready-made theme names itself and themes a MetroTag with its own colours, and
+    ' Each ready-made theme names itself and themes a MetroTag with its own colours, and
     ' tab header text stands out from the header.
     <Fact>
     Public Sub ReadyMadeThemesApplyTheirOwnColours()

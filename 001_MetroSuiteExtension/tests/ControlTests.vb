@@ -2,7 +2,7 @@ Imports System.Drawing.Drawing2D
 
 Public Class ControlTests
 
-    ' Job 4: Value is clamped at Maximum, ProgressChanged reports the clamped value, lowering
+    ' Value is clamped at Maximum, ProgressChanged reports the clamped value, lowering
     ' Maximum pulls Value down with it without an event, and a Maximum of 0 still paints.
     <Fact>
     Public Sub TriangularProgressClampsValueAndReportsIt()
@@ -24,7 +24,7 @@ Public Class ControlTests
         End Using
     End Sub
 
-    ' Job 4: the Dark preset sets the dark colours; Custom keeps the colours and turns AutoStyle off.
+    ' The Dark preset sets the dark colours; Custom keeps the colours and turns AutoStyle off.
     <Fact>
     Public Sub TriangularProgressStylePresets()
         Dim progress As New MetroTriangularProgress()
@@ -49,7 +49,7 @@ Public Class ControlTests
         Return bmp
     End Function
 
-    ' Job 3: a MetroTag is filled with TagColor inside its border, the border lies on its edge,
+    ' A MetroTag is filled with TagColor inside its border, the border lies on its edge,
     ' its rounded corners follow Curve, and the hatch mixes EffectColor into the fill.
     <Fact>
     Public Sub TagPaintsFillBorderAndHatch()

@@ -10,7 +10,7 @@ Public Class ThemeFileTests
         Return path
     End Function
 
-    ' Jobs 6 and 7: a theme written with ToFile and read with FromFile keeps every colour, its
+    ' A theme written with ToFile and read with FromFile keeps every colour, its
     ' alpha included, both flags and its texts.
     <Fact>
     Public Sub RoundTripKeepsEveryColourAndBothFlags()

@@ -24,7 +24,7 @@ Public Class LoadDDSTests
         Return path
     End Function
 
-    ' Job 2: GetDDSFile decodes frame 0 and shows it, pixel for pixel, in the default Form1's PictureBox19.
+    ' GetDDSFile decodes frame 0 and shows it, pixel for pixel, in the default Form1's PictureBox19.
     <Fact>
     Public Sub ShowsTheDdsTextureInPictureBox19()
         Dim pixels(3, 1) As Color

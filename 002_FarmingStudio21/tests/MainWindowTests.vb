@@ -2,7 +2,7 @@
 
 Public Class MainWindowTests
 
-    ' Job 1: the main window, made as the program makes it (the default instance that
+    ' The main window, made as the program makes it (the default instance that
     ' MyApplication.OnCreateMainForm hands on), shows its pages, images and texts, and takes input.
     <Fact>
     Public Sub MainWindowOpensWithItsPagesAndTakesInput()
