@@ -59,16 +59,15 @@ Public Class LoadDDS
     ''' order of creation, and the picture it replaces is disposed.
     ''' </summary>
     Public Sub GetDDSFile(ByVal DDSPath As String)
-        Dim filename As String = DDSPath
         Dim width As Integer = 0, height As Integer = 0, cbBufferSize As Integer = 0, frame As Integer = 0
         Dim rect As New WICRect
-        Dim pIBitmap As IntPtr = IntPtr.Zero, pIBitmapNonPre As IntPtr = IntPtr.Zero, pIDecoder As IntPtr = IntPtr.Zero,
+        Dim pIBitmapNonPre As IntPtr = IntPtr.Zero, pIDecoder As IntPtr = IntPtr.Zero,
             pIWICFactory As IntPtr = IntPtr.Zero, pIBitmapFrame As IntPtr = IntPtr.Zero, pIFormatConverter As IntPtr = IntPtr.Zero
         Dim pILock As IntPtr = IntPtr.Zero, pv As IntPtr = IntPtr.Zero
 
         If CreateImagingFactory(WINCODEC_SDK_VERSION2, pIWICFactory) = S_OK Then
 
-            If CreateDecoderFromFilename(pIWICFactory, filename, IntPtr.Zero, WICAccessOption.GENERIC_READ,
+            If CreateDecoderFromFilename(pIWICFactory, DDSPath, IntPtr.Zero, WICAccessOption.GENERIC_READ,
                        WICDecodeOptions.WICDecodeMetadataCacheOnLoad, pIDecoder) = S_OK Then
 
                 ' The frame count must be checked first, because GetFrame(0) needs at least one
@@ -97,7 +96,7 @@ Public Class LoadDDS
                                         If GetDataPointer(pILock, cbBufferSize, pv) = S_OK Then
                                             ' The buffer size comes from WIC. For a 256x256 image
                                             ' at 4 bytes per pixel, it is 262144 bytes.
-                                            Dim buffer((cbBufferSize - 1)) As Byte
+                                            Dim buffer(cbBufferSize - 1) As Byte
                                             Marshal.Copy(pv, buffer, 0, cbBufferSize)
                                             Dim bitmap = New Bitmap(width, height, Imaging.PixelFormat.Format32bppArgb)
                                             Dim BmpData As BitmapData = bitmap.LockBits(New Rectangle(0, 0, width, height),
