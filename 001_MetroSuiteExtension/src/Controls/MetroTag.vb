@@ -237,7 +237,6 @@ Public Class MetroTag
                 g.DrawString(If(_UpperText = True, Me.Text.ToUpper, Me.Text), Font, mText, vRect, vFormat)
             End Using
         End Using
-        vRect = Nothing
         MyBase.OnPaint(e)
     End Sub
 #End Region

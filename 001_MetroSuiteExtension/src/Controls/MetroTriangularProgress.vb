@@ -139,7 +139,6 @@ Public Class MetroTriangularProgress
                         ' must stay in this order.
                         _GradientColor = MetroColors.ChangeColorBrightness(_ProgressColor, -0.2)
                         ForeColor = MetroColors.LightFont
-                        Exit Select
                     Case Style.Dark
                         _ProgressColor = MetroColors.AccentBlue
                         ' Dark keeps the light border colour; only the default fill and ForeColor
@@ -148,12 +147,10 @@ Public Class MetroTriangularProgress
                         _DefaultColor = MetroColors.DarkDefault
                         _GradientColor = MetroColors.ChangeColorBrightness(_ProgressColor, -0.2)
                         ForeColor = MetroColors.DarkFont
-                        Exit Select
                     Case Else
                         ' Any other Style value leaves the colours unchanged and switches
                         ' AutoStyle off.
                         _AutoStyle = False
-                        Exit Select
                 End Select
 
                 Invalidate()
@@ -253,15 +250,15 @@ Public Class MetroTriangularProgress
         ' at (Width / 2, Height), so the two never coincide.
         Dim fHeight As Integer = CInt(If(_Maximum = 0, 0, _Value / _Maximum) * (Height - 2)) + 2
         ' The progress triangle shares both base corners with the outline; only its apex moves.
-        Dim vPoints As Point() = New Point(2) {New Point(0, Height - 1), New Point(CInt(Width / 2), Height - fHeight), New Point(Width, Height - 1)}
+        Dim vPoints As Point() = New Point() {New Point(0, Height - 1), New Point(CInt(Width / 2), Height - fHeight), New Point(Width, Height - 1)}
         g.SmoothingMode = SmoothingMode.AntiAlias
 
         Using p As New Pen(_BorderColor)
             Using s As New SolidBrush(_DefaultColor)
-                g.FillPolygon(s, New Point(2) {New Point(0, Height - 1), New Point(CInt(Width / 2), 0), New Point(Width, Height - 1)})
+                g.FillPolygon(s, New Point() {New Point(0, Height - 1), New Point(CInt(Width / 2), 0), New Point(Width, Height - 1)})
             End Using
 
-            g.DrawPolygon(p, New Point(2) {New Point(0, Height - 1), New Point(CInt(Width / 2), 0), New Point(Width, Height - 1)})
+            g.DrawPolygon(p, New Point() {New Point(0, Height - 1), New Point(CInt(Width / 2), 0), New Point(Width, Height - 1)})
         End Using
 
         ' The gradient runs from the bottom centre in ProgressColor up to the progress apex. When

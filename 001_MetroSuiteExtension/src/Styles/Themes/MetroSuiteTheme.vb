@@ -865,11 +865,8 @@ Namespace Styles.Themes
                 parent.ForeColor = Me.FormForeColor
             End If
 
-            ' A list of controls to style.
-            Dim children As List(Of Control) = New List(Of Control)()
-
-            ' Recursive control-finder.
-            children = Design.Controls.FindAllChildren(parent)
+            ' A list of controls to style, from the recursive control-finder.
+            Dim children As List(Of Control) = Design.Controls.FindAllChildren(parent)
 
             ' Apply theme on children.
             For Each child As Control In children
